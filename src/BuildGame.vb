@@ -1,0 +1,96 @@
+Module BuildGame
+
+#Region "Build Game"
+
+    Public Sub BuildJar(ByVal status As ToolStripStatusLabel)
+        status.Text = "Erasing Build folder's content"
+        ' Lets the status label repaint before the blocking work.
+        Application.DoEvents()
+
+        Dim del_file As String = WorkingDirectory & "\build\*.*"
+
+        ' Kill raises an error when nothing matches, hence the Dir check. Subfolders are not
+        ' deleted.
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        status.Text = "Erasing Compiled folder's content"
+        Application.DoEvents()
+        del_file = WorkingDirectory & "\build\compiled\*.*"
+
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        status.Text = "Copying Files..."
+        Application.DoEvents()
+
+        MoveFiles(WorkingDirectory & "\src", WorkingDirectory & "\build\compiled")
+
+        del_file = WorkingDirectory & "\build\compiled\*.java"
+
+        ' Only the compiled output and resources may stay in compiled, so the copied sources are
+        ' removed.
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        status.Text = "Compiling source files..."
+        Application.DoEvents()
+        ' Wait is True, so each tool finishes before the next step reads its output.
+        Shell("C:\Program Files\Java\jdk1.6.0_02\bin\javac.exe -Xlint:unchecked -classpath C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d C:\Users\Dradabex\BoomstickSE\build\compiled C:\Users\Dradabex\BoomstickSE\src\*.java", AppWinStyle.NormalFocus, True)
+
+        status.Text = "Erasing Preverified folder's content"
+        Application.DoEvents()
+        del_file = WorkingDirectory & "\build\preverified\*.*"
+
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        status.Text = "Preverifying source files..."
+        Application.DoEvents()
+        Shell(SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\bin\preverify1.1.exe -classpath C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d C:\Users\Dradabex\BoomstickSE\build\preverified -target CLDC1.1 C:\Users\Dradabex\BoomstickSE\build\compiled", AppWinStyle.NormalFocus, True)
+
+        status.Text = "Erasing Compiled folder's content"
+        Application.DoEvents()
+        del_file = WorkingDirectory & "\build\compiled\*.class"
+
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        status.Text = "Copying Files..."
+        Application.DoEvents()
+
+        del_file = WorkingDirectory & "\suitebuild\*.*"
+
+        If Dir(del_file) <> "" Then Kill(del_file)
+
+        MoveFiles(WorkingDirectory & "\build\preverified", WorkingDirectory & "\suitebuild")
+        MoveFiles(WorkingDirectory & "\build\compiled", WorkingDirectory & "\suitebuild")
+
+        Shell("C:\Program Files\Java\jdk1.6.0_02\bin\jar.exe cfm C:\Users\Dradabex\BoomstickSE\BoomstickSE.jar C:\Users\Dradabex\BoomstickSE\manifest.mf -C C:\Users\Dradabex\BoomstickSE\suitebuild .", AppWinStyle.NormalFocus, True)
+
+    End Sub
+
+    Public Sub MoveFiles(ByVal Src As String, ByVal Dst As String)
+
+        ' Ensures file names can be appended directly; an empty Dst throws here.
+        If Dst.Chars(Dst.Length - 1) <> IO.Path.DirectorySeparatorChar Then
+            Dst &= IO.Path.DirectorySeparatorChar
+        End If
+
+        If Not IO.Directory.Exists(Dst) Then
+            IO.Directory.CreateDirectory(Dst)
+        End If
+
+        'For each item in the directory
+        For Each Packet As String In IO.Directory.GetFileSystemEntries(Src)
+            'If it is a subdirectory, recursively call this sub-routine
+            If IO.Directory.Exists(Packet) Then
+                ' Skips folders ending in .svn so version-control metadata is not packed.
+                If Packet.Substring(Len(Packet) - 4) <> ".svn" Then
+                    MoveFiles(Packet, Dst & IO.Path.GetFileName(Packet))
+                End If
+                'else, copy it to the specified directory
+            Else
+                ' Files are copied, not moved, and existing targets are overwritten.
+                IO.File.Copy(Packet, Dst & IO.Path.GetFileName(Packet), True)
+            End If
+        Next
+
+    End Sub
+#End Region
+End Module
