@@ -33,7 +33,7 @@ Module BuildGame
         status.Text = "Compiling source files..."
         Application.DoEvents()
         ' Wait is True, so each tool finishes before the next step reads its output.
-        Shell("C:\Program Files\Java\jdk1.6.0_02\bin\javac.exe -Xlint:unchecked -classpath C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d C:\Users\Dradabex\BoomstickSE\build\compiled C:\Users\Dradabex\BoomstickSE\src\*.java", AppWinStyle.NormalFocus, True)
+        Shell("javac -Xlint:unchecked -classpath " & SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;" & SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d " & WorkingDirectory & "\build\compiled " & WorkingDirectory & "\src\*.java", AppWinStyle.NormalFocus, True)
 
         status.Text = "Erasing Preverified folder's content"
         Application.DoEvents()
@@ -43,7 +43,7 @@ Module BuildGame
 
         status.Text = "Preverifying source files..."
         Application.DoEvents()
-        Shell(SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\bin\preverify1.1.exe -classpath C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;C:\SonyEricsson\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d C:\Users\Dradabex\BoomstickSE\build\preverified -target CLDC1.1 C:\Users\Dradabex\BoomstickSE\build\compiled", AppWinStyle.NormalFocus, True)
+        Shell(SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\bin\preverify1.1.exe -classpath " & SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\midpapi20.jar;" & SonyEricssonSDK & "\JavaME_SDK_CLDC\PC_Emulation\WTK2\lib\cldcapi11.jar -d " & WorkingDirectory & "\build\preverified -target CLDC1.1 " & WorkingDirectory & "\build\compiled", AppWinStyle.NormalFocus, True)
 
         status.Text = "Erasing Compiled folder's content"
         Application.DoEvents()
@@ -61,7 +61,7 @@ Module BuildGame
         MoveFiles(WorkingDirectory & "\build\preverified", WorkingDirectory & "\suitebuild")
         MoveFiles(WorkingDirectory & "\build\compiled", WorkingDirectory & "\suitebuild")
 
-        Shell("C:\Program Files\Java\jdk1.6.0_02\bin\jar.exe cfm C:\Users\Dradabex\BoomstickSE\BoomstickSE.jar C:\Users\Dradabex\BoomstickSE\manifest.mf -C C:\Users\Dradabex\BoomstickSE\suitebuild .", AppWinStyle.NormalFocus, True)
+        Shell("jar cfm " & WorkingDirectory & "\BoomstickSE.jar " & WorkingDirectory & "\manifest.mf -C " & WorkingDirectory & "\suitebuild .", AppWinStyle.NormalFocus, True)
 
     End Sub
 

@@ -17,7 +17,7 @@ Public Class LevelEditor
   Dim Tiles() As Image
   ''' <summary>
   ''' Set by every edit and cleared only by loading or saving. It is checked when the form is
-  ''' disposed.
+  ''' closed.
   ''' </summary>
   Dim Changes As Boolean = False
 
@@ -26,7 +26,7 @@ Public Class LevelEditor
     PictureBox1.BackgroundImage = Button4.Image
   End Sub
 
-  Private Sub LevelEditor_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+  Private Sub LevelEditor_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
     If Changes Then
       If MsgBox("There are unsaved changes, would you like to save?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         SaveLevel(FilePath, MyMap)
