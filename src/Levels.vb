@@ -131,7 +131,7 @@ Public Class Levels
                 ' Must match the title built below, so a level whose editor is already open gets
                 ' focus instead of a second window.
                 If childform.Text = "Level Editor - " & WorkingDirectory & "\src" & LevelsMod.Levels(mCurItem).Path.Replace("/", "\") Then
-                    childform.Focus()
+                    childform.Activate()
                     Exit Sub
                 End If
             Next

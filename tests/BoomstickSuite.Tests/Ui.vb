@@ -16,9 +16,14 @@ Module Ui
         Return main
     End Function
 
+    ''' <summary>A new, empty folder of the test's own in the temp folder.</summary>
+    Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+    End Function
+
     ''' <summary>A new working folder holding src and Boomstick Suite, chosen as in Preferences.</summary>
     Function NewWorkingFolder() As String
-        Dim wd As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim wd As String = NewFolder()
         Directory.CreateDirectory(Path.Combine(wd, "src"))
         Directory.CreateDirectory(Path.Combine(wd, "Boomstick Suite"))
         Settings.WorkingDirectory = wd
