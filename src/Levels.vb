@@ -128,8 +128,8 @@ Public Class Levels
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click, ListBox1.DoubleClick
         If Not mCurItem = -1 Then
             For Each childform As Form In SuiteParent.MdiChildren
-                ' Must match the title built below, so a level whose editor is already open gets
-                ' focus instead of a second window.
+                ' Must match the title built below, so a level whose editor is already open is
+                ' brought to the front instead of a second window.
                 If childform.Text = "Level Editor - " & WorkingDirectory & "\src" & LevelsMod.Levels(mCurItem).Path.Replace("/", "\") Then
                     childform.Activate()
                     Exit Sub
