@@ -10,7 +10,7 @@ Public Class LevelEditor
   Dim Brush As Integer
   ''' <summary>
   ''' One-based index into MyMap.Sequences, equal to the list index plus one. -1 means nothing is
-  ''' selected, and every edit handler exits on it.
+  ''' selected, and every edit handler but New exits on it.
   ''' </summary>
   Dim mCurItem As Integer = -1
   Dim Picts() As PictureBox
@@ -110,6 +110,8 @@ Public Class LevelEditor
     If mCurItem = -1 Then Exit Sub
     LevelEditorMod.RemoveSequence(MyMap, mCurItem)
     RefreshList()
+    ' Removal shifts the later sequences down, so the old index no longer matches a row.
+    mCurItem = -1
     Changes = True
   End Sub
 
@@ -126,6 +128,7 @@ Public Class LevelEditor
       If mCurItem = -1 Then Exit Sub
       LevelEditorMod.RemoveSequence(MyMap, mCurItem)
       RefreshList()
+      mCurItem = -1
       Changes = True
     End If
   End Sub
@@ -139,7 +142,6 @@ Public Class LevelEditor
   End Sub
 
   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-    If mCurItem = -1 Then Exit Sub
     LevelEditorMod.AddSequence(MyMap)
     RefreshList()
     ' The new sequence is last. Subtracting one turns its one-based slot into a list index.
@@ -149,20 +151,23 @@ Public Class LevelEditor
 
   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
     If mCurItem = -1 Then Exit Sub
-    LevelEditorMod.MoveSequenceUp(MyMap, mCurItem)
+    ' Kept aside, since clearing the list may reset mCurItem to -1.
+    Dim moved As Integer = mCurItem
+    LevelEditorMod.MoveSequenceUp(MyMap, moved)
     RefreshList()
     ' Keeps the selection on the moved sequence. The first one cannot move up, so its index stays.
-    If mCurItem <> 1 Then mCurItem -= 1
-    ListBox1.SelectedIndex = mCurItem - 1
+    If moved <> 1 Then moved -= 1
+    ListBox1.SelectedIndex = moved - 1
     Changes = True
   End Sub
 
   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
     If mCurItem = -1 Then Exit Sub
-    LevelEditorMod.MoveSequenceDown(MyMap, mCurItem)
+    Dim moved As Integer = mCurItem
+    LevelEditorMod.MoveSequenceDown(MyMap, moved)
     RefreshList()
-    If mCurItem <> UBound(MyMap.Sequences) Then mCurItem += 1
-    ListBox1.SelectedIndex = mCurItem - 1
+    If moved <> UBound(MyMap.Sequences) Then moved += 1
+    ListBox1.SelectedIndex = moved - 1
     Changes = True
   End Sub
 

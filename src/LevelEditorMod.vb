@@ -38,8 +38,9 @@ Module LevelEditorMod
 	End Function
 
 	Public Sub SaveLevel(ByVal thePath As String, ByVal theMap As Map)
-		' The old file is deleted first so a shorter save leaves no stale trailing lines.
-		Kill(thePath)
+		' The old file is deleted first so a shorter save leaves no stale trailing lines. Kill raises
+		' an error when the file is gone, hence the Dir check.
+		If Dir(thePath) <> "" Then Kill(thePath)
 		Dim levelStream As New IO.FileStream(thePath, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
 		Dim levelWriter As New IO.StreamWriter(levelStream)
 		' File layout: sequence count, interval, then nine hole values per sequence.

@@ -11,6 +11,8 @@ Public Class Levels
             If Not mCurItem = -1 Then
                 RemoveLevel(mCurItem)
                 RefreshList()
+                ' Removal shifts the later levels down, so the old index no longer matches a row.
+                mCurItem = -1
             End If
             e.Handled = True
         End If
@@ -61,6 +63,7 @@ Public Class Levels
         If Not mCurItem = -1 Then
             RemoveLevel(mCurItem)
             RefreshList()
+            mCurItem = -1
         End If
     End Sub
 
@@ -77,8 +80,8 @@ Public Class Levels
             tFile = tFile & ".txt"
             ' Close releases the handle that File.Create leaves open.
             If Dir(WorkingDirectory & "\src\" & tFile) = "" Then System.IO.File.Create(WorkingDirectory & "\src\" & tFile).Close()
-            tFile = "/" & tFile
         End If
+        tFile = "/" & tFile
         AddLevel(tName, tGold, tFile, tImage, tCaption)
         RefreshList()
     End Sub
@@ -118,7 +121,8 @@ Public Class Levels
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         OpenFileDialog.InitialDirectory = WorkingDirectory
         OpenFileDialog.Filter = "Boomstick Level Files (*.txt) |*.txt"
-        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+        ' A file outside src has no path from it, so it leaves the field as it was.
+        If OpenFileDialog.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog.FileName.Replace("\", "/").StartsWith(WorkingDirectory.Replace("\", "/") & "/src/") Then
             ' Drops the length of WorkingDirectory plus "/src/" and adds "/". Example: "C:\g" plus
             ' "/src/" is 9 characters, so "C:\g\src\a.txt" becomes "/a.txt".
             mLevelFile.Text = "/" & OpenFileDialog.FileName.Substring(Len(WorkingDirectory & "/src/"))

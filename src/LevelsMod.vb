@@ -48,7 +48,7 @@ Module LevelsMod
 
     Public Sub SaveLevels()
         ' Deleting first means a shorter list cannot leave old lines at the end of the file.
-        Kill(Settings.WorkingDirectory + "/src/Levels.txt")
+        If Dir(Settings.WorkingDirectory + "/src/Levels.txt") <> "" Then Kill(Settings.WorkingDirectory + "/src/Levels.txt")
         Dim levelFile As System.IO.FileStream = _
             New System.IO.FileStream(Settings.WorkingDirectory + "/src/Levels.txt", _
                                      System.IO.FileMode.OpenOrCreate, _

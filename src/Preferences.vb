@@ -7,8 +7,7 @@ Public Class Preferences
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Three buttons share one folder browser, so each sets its own description.
         FolderBrowser.Description = "Select your boomstick working directory."
-        FolderBrowser.ShowDialog()
-        tbWorkingDirectory.Text = FolderBrowser.SelectedPath
+        If FolderBrowser.ShowDialog() = DialogResult.OK Then tbWorkingDirectory.Text = FolderBrowser.SelectedPath
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -37,15 +36,13 @@ Public Class Preferences
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         FolderBrowser.Description = "Select your photoshop directory."
-        FolderBrowser.ShowDialog()
         ' The field holds the executable, not the folder: picking C:\Adobe stores
         ' C:\Adobe\Photoshop.exe.
-        mPhotoshopPath.Text = FolderBrowser.SelectedPath + "\Photoshop.exe"
+        If FolderBrowser.ShowDialog() = DialogResult.OK Then mPhotoshopPath.Text = FolderBrowser.SelectedPath + "\Photoshop.exe"
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         FolderBrowser.Description = "Select your sony ericsson sdk directory."
-        FolderBrowser.ShowDialog()
-        mSESDK.Text = FolderBrowser.SelectedPath
+        If FolderBrowser.ShowDialog() = DialogResult.OK Then mSESDK.Text = FolderBrowser.SelectedPath
     End Sub
 End Class

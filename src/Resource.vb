@@ -43,8 +43,9 @@ Module Resources
         Do Until LCase(data) = "eof"
             If data = "" Then Exit Do
             ' Each line is a type word, a quoted name and a quoted path separated by single
-            ' spaces, such as image "hero" "gfx/hero.png".
-            Dim theData() As String = data.Split(" ")
+            ' spaces, such as image "hero" "gfx/hero.png". Only a space followed by an even number
+            ' of quotes separates, so a space inside the quotes stays in its field.
+            Dim theData() As String = System.Text.RegularExpressions.Regex.Split(data, " (?=(?:[^""]*""[^""]*"")*[^""]*$)")
 
             ReDim Preserve mResources(UBound(mResources) + 1)
             Dim upper As Integer = UBound(mResources)
@@ -69,7 +70,7 @@ Module Resources
 
         ' The old file is deleted first because OpenOrCreate does not truncate. Otherwise a
         ' shorter save would keep the tail of the previous contents.
-        Kill(Settings.WorkingDirectory & "/src/" & path)
+        If Dir(Settings.WorkingDirectory & "/src/" & path) <> "" Then Kill(Settings.WorkingDirectory & "/src/" & path)
         Dim fs As New IO.FileStream(Settings.WorkingDirectory & "/src/" & path, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
         Dim stream As New IO.StreamWriter(fs)
 

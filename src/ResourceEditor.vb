@@ -75,11 +75,12 @@ Public Class ResourceEditor
             e.Handled = True
         End If
     End Sub
-    Private Sub ViewBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ViewBox.MouseUp
+    Private Sub ViewBox_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewBox.MouseUp, ViewBox.KeyUp
         ' Reset first so the TextChanged and SelectedIndexChanged handlers fired by the lines
         ' below don't write the new values into the previous entry.
         mCurItem = -1
-        ' Only a single selection can be edited.
+        ' Runs after a click or a key, so a row chosen with the keyboard is edited too. Only a
+        ' single selection can be edited.
         If ViewBox.SelectedIndices.Count <> 1 Then ViewBox.SelectedIndices.Clear() : Exit Sub
         ' Convert the 0-based row to the 1-based entry index.
         Dim item As Integer = ViewBox.SelectedIndices(0) + 1
@@ -89,6 +90,8 @@ Public Class ResourceEditor
         Select Case Resources.mResources(item).Type
             Case Resources.ResourceType.Image
                 mType.Text = "Image"
+                ' The old preview is disposed, which frees memory and releases its file.
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 Try 'try to load the image path here for preview
                     PictureBox1.Image = Image.FromFile(Settings.WorkingDirectory & "/src" & Resources.mResources(item).Path)
                 Catch ex As Exception
@@ -168,24 +171,26 @@ Public Class ResourceEditor
                 OpenFileDialog.Filter = "Sound Files (Wav) |*.wav" 'WAV files
         End Select
         OpenFileDialog.InitialDirectory = Settings.WorkingDirectory & "/src"
-        OpenFileDialog.ShowDialog()
+        ' Cancel keeps the path, whatever file an earlier pick left in FileName.
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         'Finalize the file path
         If OpenFileDialog.FileName = "" Then Exit Sub
         Dim lPath As String = OpenFileDialog.FileName
         'We could check if the lpath has WD in it, if it does, trim the WD and stuff
-        If lPath.Length >= Len(Settings.WorkingDirectory) AndAlso lPath.Substring(0, Len(Settings.WorkingDirectory)) = Settings.WorkingDirectory Then
+        If lPath.Replace("\", "/").StartsWith(Settings.WorkingDirectory.Replace("\", "/") & "/src/") Then
             'Now trim the /src too
             lPath = lPath.Substring(Settings.WorkingDirectory.Length + Len("/src"))
             lPath = lPath.Replace("\", "/")
             mPath.Text = lPath
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             Try 'try to load the image path here for preview
                 PictureBox1.Image = Image.FromFile(Settings.WorkingDirectory & "/src" & lPath)
             Catch ex As Exception
                 PictureBox1.Image = Nothing
             End Try
         Else
-            ' A file outside the working directory clears the path.
+            ' A file outside the src folder of the working directory clears the path.
             lPath = ""
             mPath.Text = lPath
             Exit Sub

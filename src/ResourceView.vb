@@ -60,6 +60,8 @@ Public Class ResourceView
         RemoveResourceFile(mCurItem)
         SaveResourceView()
         RefreshList()
+        ' Removal shifts the later files down, so the old index no longer matches a row.
+        mCurItem = -1
 
     End Sub
 
@@ -74,6 +76,7 @@ Public Class ResourceView
             RemoveResourceFile(mCurItem)
             SaveResourceView()
             RefreshList()
+            mCurItem = -1
         End If
 
     End Sub

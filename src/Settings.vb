@@ -6,7 +6,7 @@ Module Settings
 
     Public Sub SaveSettings()
 
-        Dim fs As New IO.FileStream("Settings.BSS", IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+        Dim fs As New IO.FileStream(Application.StartupPath & "/Settings.BSS", IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
         Dim stream As New IO.StreamWriter(fs)
         ' The order is fixed as working folder, image editor path, then SDK folder. LoadSettings
         ' reads them back in this order.
@@ -26,7 +26,7 @@ Module Settings
             Exit Sub
         End If
 
-        Dim fs As New IO.FileStream("Settings.BSS", IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
+        Dim fs As New IO.FileStream(Application.StartupPath & "/Settings.BSS", IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
         Dim stream As New IO.StreamReader(fs)
 
         WorkingDirectory = stream.ReadLine

@@ -75,15 +75,15 @@ Public Class RulesTests
         File.WriteAllLines(wd & "/src/list.txt", {"IMAGE ""hero"" ""/hero.png""", "music ""theme"" ""/theme.mid""", "EOF", "sound ""late"" ""/late.wav"""})
         LoadResources("list.txt")
         Assert.Equal(2, UBound(mResources))
-        AddResource("boom", ResourceType.Sound, "/boom.wav")
+        AddResource("big boom", ResourceType.Sound, "/sfx/big boom.wav")
         AddResource("shot", ResourceType.Sound, "/shot.wav")
         RemoveResource(1)
         RemoveResource(3)
         SaveResources("list.txt")
 
-        Assert.Equal({"music ""theme"" ""/theme.mid""", "sound ""boom"" ""/boom.wav""", "eof", ""}, File.ReadAllLines(wd & "/src/list.txt"))
+        Assert.Equal({"music ""theme"" ""/theme.mid""", "sound ""big boom"" ""/sfx/big boom.wav""", "eof", ""}, File.ReadAllLines(wd & "/src/list.txt"))
         LoadResources("list.txt")
-        Assert.Equal({"Music", "Sound"}, mResources.Skip(1).Select(Function(r) r.Type.ToString()))
+        Assert.Equal({"Music theme /theme.mid", "Sound big boom /sfx/big boom.wav"}, mResources.Skip(1).Select(Function(r) String.Join(" ", r.Type, r.Name, r.Path)))
     End Sub
 
 End Class
