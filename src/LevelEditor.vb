@@ -26,7 +26,7 @@ Public Class LevelEditor
     PictureBox1.BackgroundImage = Button4.Image
   End Sub
 
-  Private Sub LevelEditor_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+  Private Sub LevelEditor_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
     If Changes Then
       If MsgBox("There are unsaved changes, would you like to save?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         SaveLevel(FilePath, MyMap)

@@ -34,7 +34,7 @@ Public Class Levels
         End If
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mLevelName.TextChanged
+    Private Sub mLevelName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mLevelName.TextChanged
         If Not mCurItem = -1 Then
             LevelsMod.Levels(mCurItem).Name = mLevelName.Text
             ' Changes the row text in place so the new name shows without a full refresh.
