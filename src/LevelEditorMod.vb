@@ -24,13 +24,11 @@ Module LevelEditorMod
 		For seqIndex = 1 To seqCount
 			ReDim newMap.Sequences(seqIndex).Holes(8)
 		Next
-		seqCount = CInt(ScriptReader.ReadLine())
-		newMap.Interval = seqCount
+		newMap.Interval = CInt(ScriptReader.ReadLine())
 		'Collect data into sequence arrays 1-based
 		For seqIndex = 1 To UBound(newMap.Sequences)
 			For holeIndex = 0 To 8
-				seqCount = CInt(ScriptReader.ReadLine())
-				newMap.Sequences(seqIndex).Holes(holeIndex) = seqCount
+				newMap.Sequences(seqIndex).Holes(holeIndex) = CInt(ScriptReader.ReadLine())
 			Next holeIndex
 		Next seqIndex
 		ScriptReader.Close()
@@ -76,7 +74,7 @@ Module LevelEditorMod
 		If index = 1 Then
 			Exit Sub
 		End If
-		Dim tempSeq As New Sequence
+		Dim tempSeq As Sequence
 		tempSeq = theMap.Sequences(index - 1)
 		theMap.Sequences(index - 1) = theMap.Sequences(index)
 		theMap.Sequences(index) = tempSeq
@@ -86,7 +84,7 @@ Module LevelEditorMod
 		If index = UBound(theMap.Sequences) Then
 			Exit Sub
 		End If
-		Dim tempSeq As New Sequence
+		Dim tempSeq As Sequence
 		tempSeq = theMap.Sequences(index + 1)
 		theMap.Sequences(index + 1) = theMap.Sequences(index)
 		theMap.Sequences(index) = tempSeq
