@@ -136,14 +136,13 @@ Public Class ResourceEditor
 
     Private Sub mType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mType.SelectedIndexChanged
         If mCurItem <> -1 Then
-            Dim item As Integer = mCurItem
             Select Case mType.Text
                 Case "Image"
-                    Resources.mResources(item).Type = Resources.ResourceType.Image
+                    Resources.mResources(mCurItem).Type = Resources.ResourceType.Image
                 Case "Music"
-                    Resources.mResources(item).Type = Resources.ResourceType.Music
+                    Resources.mResources(mCurItem).Type = Resources.ResourceType.Music
                 Case "Sound"
-                    Resources.mResources(item).Type = Resources.ResourceType.Sound
+                    Resources.mResources(mCurItem).Type = Resources.ResourceType.Sound
             End Select
             ' Column 1 is Type and column 2 is Path.
             ViewBox.Items.Item(mCurItem - 1).SubItems(1).Text = mType.Text
@@ -152,11 +151,10 @@ Public Class ResourceEditor
 
     Private Sub mPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mPath.TextChanged
         If mCurItem <> -1 Then
-            Dim item As Integer = mCurItem
             'We shouldnt need to check because there is no directory we can give
             'while still being able to set an empty path.
-            Resources.mResources(item).Path = mPath.Text
-            ViewBox.Items.Item(mCurItem - 1).SubItems(2).Text = Resources.mResources(item).Path
+            Resources.mResources(mCurItem).Path = mPath.Text
+            ViewBox.Items.Item(mCurItem - 1).SubItems(2).Text = Resources.mResources(mCurItem).Path
         End If
     End Sub
 
@@ -191,8 +189,7 @@ Public Class ResourceEditor
             End Try
         Else
             ' A file outside the src folder of the working directory clears the path.
-            lPath = ""
-            mPath.Text = lPath
+            mPath.Text = ""
             Exit Sub
         End If
     End Sub
@@ -206,19 +203,19 @@ Public Class ResourceEditor
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         If mCurItem <> -1 And Settings.PhotoshopPath <> "" Then
-            Dim a As String = Settings.WorkingDirectory & "/src" & Resources.mResources(mCurItem).Path
+            Dim imagePath As String = Settings.WorkingDirectory & "/src" & Resources.mResources(mCurItem).Path
             ' The path goes to an external program, so it uses backslashes and is quoted to allow
             ' spaces.
-            a = a.Replace("/", "\")
-            Shell(Settings.PhotoshopPath & " -open """ & a & """", AppWinStyle.NormalFocus)
+            imagePath = imagePath.Replace("/", "\")
+            Shell(Settings.PhotoshopPath & " -open """ & imagePath & """", AppWinStyle.NormalFocus)
         End If
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         If mCurItem <> -1 Then
-            Dim a As String = Settings.WorkingDirectory & "/src" & Resources.mResources(mCurItem).Path
-            a = a.Replace("/", "\")
-            Shell("mspaint """ & a & """", AppWinStyle.NormalFocus)
+            Dim imagePath As String = Settings.WorkingDirectory & "/src" & Resources.mResources(mCurItem).Path
+            imagePath = imagePath.Replace("/", "\")
+            Shell("mspaint """ & imagePath & """", AppWinStyle.NormalFocus)
         End If
     End Sub
 
