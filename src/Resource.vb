@@ -76,14 +76,14 @@ Module Resources
 
         For I = 1 To UBound(mResources)
             With mResources(I)
-                Dim theLetter As String = ""
-                If .Type = ResourceType.Image Then theLetter = "image"
-                If .Type = ResourceType.Music Then theLetter = "music"
-                If .Type = ResourceType.Sound Then theLetter = "sound"
+                Dim theTypeWord As String = ""
+                If .Type = ResourceType.Image Then theTypeWord = "image"
+                If .Type = ResourceType.Music Then theTypeWord = "music"
+                If .Type = ResourceType.Sound Then theTypeWord = "sound"
 
                 ' This writes the same layout LoadResources parses, with the type word first and
                 ' then the quoted name and path.
-                stream.WriteLine(theLetter & " " & FormatString(.Name) & " " & FormatString(.Path))
+                stream.WriteLine(theTypeWord & " " & FormatString(.Name) & " " & FormatString(.Path))
             End With
         Next
 
