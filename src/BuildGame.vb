@@ -77,17 +77,17 @@ Module BuildGame
         End If
 
         'For each item in the directory
-        For Each Packet As String In IO.Directory.GetFileSystemEntries(Src)
+        For Each Entry As String In IO.Directory.GetFileSystemEntries(Src)
             'If it is a subdirectory, recursively call this sub-routine
-            If IO.Directory.Exists(Packet) Then
+            If IO.Directory.Exists(Entry) Then
                 ' Skips folders ending in .svn so version-control metadata is not packed.
-                If Packet.Substring(Len(Packet) - 4) <> ".svn" Then
-                    MoveFiles(Packet, Dst & IO.Path.GetFileName(Packet))
+                If Entry.Substring(Len(Entry) - 4) <> ".svn" Then
+                    MoveFiles(Entry, Dst & IO.Path.GetFileName(Entry))
                 End If
                 'else, copy it to the specified directory
             Else
                 ' Files are copied, not moved, and existing targets are overwritten.
-                IO.File.Copy(Packet, Dst & IO.Path.GetFileName(Packet), True)
+                IO.File.Copy(Entry, Dst & IO.Path.GetFileName(Entry), True)
             End If
         Next
 
