@@ -1,13 +1,13 @@
 Module LevelEditorMod
 
 	Public Function LoadLevel(ByVal thePath As String) As Map
-		Dim scriptStream As System.IO.FileStream = New System.IO.FileStream(thePath, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
-		Dim ScriptReader As New System.IO.StreamReader(scriptStream)
+		Dim levelStream As System.IO.FileStream = New System.IO.FileStream(thePath, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+		Dim levelReader As New System.IO.StreamReader(levelStream)
 		Dim newMap As New Map
 		Dim seqCount As Integer
 		' A missing file is created empty, and reading it yields Nothing, which CInt turns into 0,
 		' so it loads as a new map.
-		seqCount = CInt(ScriptReader.ReadLine())
+		seqCount = CInt(levelReader.ReadLine())
 		If seqCount = 0 Then
 			' New map
 			newMap.Interval = 3000
@@ -16,7 +16,7 @@ Module LevelEditorMod
 			For i As Integer = 0 To 8
 				newMap.Sequences(1).Holes(i) = 0
 			Next
-			ScriptReader.Close()
+			levelReader.Close()
 			Return newMap
 		End If
 		' Sequences are 1-based: slot 0 stays unused and UBound equals the sequence count.
@@ -24,14 +24,14 @@ Module LevelEditorMod
 		For seqIndex = 1 To seqCount
 			ReDim newMap.Sequences(seqIndex).Holes(8)
 		Next
-		newMap.Interval = CInt(ScriptReader.ReadLine())
+		newMap.Interval = CInt(levelReader.ReadLine())
 		'Collect data into sequence arrays 1-based
 		For seqIndex = 1 To UBound(newMap.Sequences)
 			For holeIndex = 0 To 8
-				newMap.Sequences(seqIndex).Holes(holeIndex) = CInt(ScriptReader.ReadLine())
+				newMap.Sequences(seqIndex).Holes(holeIndex) = CInt(levelReader.ReadLine())
 			Next holeIndex
 		Next seqIndex
-		ScriptReader.Close()
+		levelReader.Close()
 		Return newMap
 	End Function
 
