@@ -7,7 +7,7 @@ Option Explicit On
 ''' n + 1.
 ''' </summary>
 Public Class ResourceEditor
-    'This holds the file path to the MDF file.
+    'This holds the path of the resource list file, relative to src.
     'This is filled in by the parent form this dialog is launched from.
     'Public so it can be accessed from the parent form.
     Public FilePath As String
